@@ -61,7 +61,7 @@ Partial Public Class DisplayForm
     ''' <summary>
     ''' This is Nothing until it is assigned, so check it before use.
     ''' </summary>
-    Private gallevelDPsetForm As frmGallevelDPset
+    Private frmjiwonDPset As frmGallevelDPset
     Dim rotationNum As Integer
     Dim rotRow As Integer
     Dim maxRotRow As Integer

@@ -1,5 +1,5 @@
 Imports MySql.Data.MySqlClient
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports cspVarSetup.modVariable
 
 Partial Public Class SurgeryBoardForm

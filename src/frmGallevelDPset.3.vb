@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
 Imports System.Security.Cryptography
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports cspVarSetup.VarSetup
 Imports cspModCommon.ModComFunction
 Imports DevExpress.XtraEditors

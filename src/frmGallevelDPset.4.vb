@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Partial Public Class frmGallevelDPset
     Inherits System.Windows.Forms.Form

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmGallevelDPset
     Inherits System.Windows.Forms.Form
 
@@ -1717,4 +1718,30 @@ Partial Class frmGallevelDPset
 
     End Sub
 
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents btnVideoVol As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnVimgDel1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnVimgDel2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnVimgDel3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnVimgDel4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnVimgDel5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents addPlaylist As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents addPlaylist2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX26 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX27 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX30 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX33 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX34 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX35 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX36 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX37 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX41 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX42 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 End Class

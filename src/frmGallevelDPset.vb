@@ -144,10 +144,13 @@ Partial Public Class frmGallevelDPset
         Return retValue
     End Function
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim jdpSettings As modJDPstructure.DisplaySettings = New modJDPstructure.DisplaySettings
 
         EnvironmentSetting() '뷰어 체크에서 설정값 불러오게함.
+        TablesSchema_SetDataTable(myCon, WSREC.DBDir, "jiwondp")
+        If Not FieldExist(WSREC.DBDir, "jiwondp", "jdp_computer") Then JiwondpCreate(myCon)
+        ktCodeSelect()
 
         Dim myComName As String = System.Environment.MachineName
 

@@ -1,0 +1,154 @@
+Imports System.Threading
+Imports MySql.Data.MySqlClient
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The tests' user: one UI thread that runs the forms, and the hands and eyes that work them from
+''' the test thread (find a control by name, click it, read it, answer a message box).
+''' </summary>
+Public Module Ui
+
+    Private _thread As Thread
+    Private _anchor As Control
+
+    Private Sub Start()
+        If _thread IsNot Nothing AndAlso _thread.IsAlive Then Return
+        Dim ready As New ManualResetEvent(False)
+        _thread = New Thread(Sub()
+                                 _anchor = New Control()
+                                 _anchor.CreateControl()
+                                 ready.Set()
+                                 Application.Run()
+                             End Sub)
+        _thread.SetApartmentState(ApartmentState.STA)
+        _thread.IsBackground = True
+        _thread.Start()
+        ready.WaitOne()
+    End Sub
+
+    Public ReadOnly Property UiThreadAlive As Boolean
+        Get
+            Return _thread.IsAlive
+        End Get
+    End Property
+
+    ''' <summary>Runs f on the UI thread and returns its value.</summary>
+    Public Function Run(Of T)(f As Func(Of T)) As T
+        Start()
+        Return CType(_anchor.Invoke(f), T)
+    End Function
+
+    Public Sub Run(a As Action)
+        Start()
+        _anchor.Invoke(a)
+    End Sub
+
+    ''' <summary>Starts a on the UI thread without waiting: for what opens a modal box or a board.</summary>
+    Public Sub Post(a As Action)
+        Start()
+        _anchor.BeginInvoke(a)
+    End Sub
+
+    Public Function WaitFor(Of T As Class)(f As Func(Of T), Optional seconds As Integer = 30) As T
+        Dim deadline = Date.Now.AddSeconds(seconds)
+        Do
+            Dim value = Run(f)
+            If value IsNot Nothing Then Return value
+            If Date.Now > deadline Then Throw New TimeoutException("waited in vain")
+            Thread.Sleep(100)
+        Loop
+    End Function
+
+    Public Sub WaitUntil(f As Func(Of Boolean), Optional seconds As Integer = 30)
+        WaitFor(Function() If(f(), "", Nothing), seconds)
+    End Sub
+
+    Public Function OpenForm(typeName As String) As Form
+        Return Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.GetType().Name = typeName AndAlso Not f.IsDisposed)
+    End Function
+
+    Public Function Find(Of T As Control)(root As Control, name As String) As T
+        Return Run(Function() CType(root.Controls.Find(name, True).Single(), T))
+    End Function
+
+    Public Function Text(root As Control, name As String) As String
+        Return Run(Function() root.Controls.Find(name, True).Single().Text)
+    End Function
+
+    ''' <summary>Clicks a control as a user does; what the click opens may keep it running.</summary>
+    Public Sub Click(root As Control, name As String)
+        Dim c = Find(Of Control)(root, name)
+        Post(Sub()
+                 If TypeOf c Is Button Then CType(c, Button).PerformClick() Else c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+             End Sub)
+        Thread.Sleep(300)
+    End Sub
+
+    ''' <summary>Waits for a message box, answers it with the button that reads answer, returns its text.</summary>
+    Public Function Answer(Optional button As String = "OK") As String
+        Dim box = WaitFor(Function() OpenForm("MessageBoxForm"))
+        Dim said = Run(Function() String.Join(" ", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                       Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box)))))
+        Run(Sub() box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick())
+        WaitUntil(Function() OpenForm("MessageBoxForm") Is Nothing)
+        Return said
+    End Function
+
+    Public Function NoMessageBox() As Boolean
+        Thread.Sleep(500)
+        Return Run(Function() OpenForm("MessageBoxForm") Is Nothing)
+    End Function
+
+End Module
+
+''' <summary>A fresh test database made from src/schema.sql, and the settings file that points at it.</summary>
+Public Module Db
+
+    Public Const Name As String = "gallevel_test"
+    Public ReadOnly ThisPc As String = Environment.MachineName
+    Public Const OtherPc As String = "OTHER-PC"
+    Public ReadOnly Today As String = Date.Now.ToString("yyyyMMdd")
+
+    Private Function Connect(Optional database As String = Name) As MySqlConnection
+        Dim con As New MySqlConnection($"Server=localhost;User ID=gallevel;Password=gallevel;Database={database};CharSet=utf8mb4;SslMode=Disabled")
+        con.Open()
+        Return con
+    End Function
+
+    Public Sub Reset(Optional dbetc As String = "4")
+        Using con = Connect("")
+            Using cmd As New MySqlCommand($"DROP DATABASE IF EXISTS {Name}; CREATE DATABASE {Name}; USE {Name}; " &
+                                          IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql")), con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Exec("INSERT INTO computer VALUES (@p0), (@p1)", ThisPc, OtherPc)
+        Exec("INSERT INTO kt VALUES ('190501', 'CT실', ''), ('190601', 'MRI실', ''), ('190700', '제외', ''), ('200101', '제외', '')")
+        IO.File.WriteAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GallevelDp.ini"),
+                             $"server=localhost{vbLf}port=3306{vbLf}user=gallevel{vbLf}password=gallevel{vbLf}database={Name}{vbLf}dbetc={dbetc}{vbLf}")
+    End Sub
+
+    Public Sub Exec(sql As String, ParamArray values As Object())
+        Using con = Connect(), cmd As New MySqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Function Query(sql As String, ParamArray values As Object()) As DataTable
+        Using con = Connect(), cmd As New MySqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim dt As New DataTable
+            Using adapter As New MySqlDataAdapter(cmd)
+                adapter.Fill(dt)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+End Module

@@ -271,7 +271,7 @@ Partial Public Class frmGallevelDPset
         Else
             ' imgname is placed as a column name without escaping, so callers pass only the five
             ' jdp_adimg names handled by the Select Case above.
-            SQL = String.Format(" SELECT {0} FROM gallevelDP WHERE jdp_computer = '{1}' ", imgname, MySqlHelper.EscapeString(If(computer, "")))
+            SQL = String.Format(" SELECT {0} FROM jiwondp WHERE jdp_computer = '{1}' ", imgname, MySqlHelper.EscapeString(If(computer, "")))
             Dim dt As DataTable = My_SELECT(myCon, SQL, WSREC.DBDir)
 
             If dt.Rows.Count <> 0 Then

@@ -83,7 +83,7 @@ Partial Public Class frmGallevelDPset
     ''' are checked: surgery, exams, endoscopy 1 to 3, all radiology, then CT, MRI and X-ray. Only
     ''' the first checked one shapes the screen.
     ''' </summary>
-    Private Sub chkUseOper_CheckedChanged(sender As Object, e As EventArgs) Handles chkUseRadiMRI.CheckedChanged, chkUseOper.CheckedChanged, chkUseEndo01.CheckedChanged, chkUseRadiCT.CheckedChanged, chkUseGumsa.CheckedChanged, chkUseRadiXray.CheckedChanged, chkUseEndo03.CheckedChanged, chkUseEndo02.CheckedChanged
+    Private Sub chkUseOper_CheckedChanged(sender As Object, e As EventArgs) Handles chkUseRadiMRI.CheckedChanged, chkUseOper.CheckedChanged, chkUseEndo01.CheckedChanged, chkUseRadiCT.CheckedChanged, chkUseGumsa.CheckedChanged, chkUseRadiXray.CheckedChanged, chkUseEndo03.CheckedChanged, chkUseEndo02.CheckedChanged, chkUseRadiAll.CheckedChanged
         If chkUseOper.CheckState = CheckState.Checked Then
             lblGallevelCode.Visible = False
             cmbGallevelCode.Visible = False
@@ -380,7 +380,7 @@ Partial Public Class frmGallevelDPset
     ''' entries. Index 0 means "don't show" and index 1 means "type it in". The SelectedIndexChanged
     ''' handler below relies on these positions.
     ''' </summary>
-    Private Sub cmbCompletion_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub cmbCompletion_VisibleChanged(sender As Object, e As EventArgs) Handles cmbCompletion.VisibleChanged
         If cmbCompletion.Visible = True Then
             cmbCompletion.Items.Clear()
             cmbCompletion.Items.Add("0  표시안함")
@@ -394,7 +394,7 @@ Partial Public Class frmGallevelDPset
 
     End Sub
 
-    Private Sub cmbCompletion_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub cmbCompletion_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbCompletion.KeyPress
         ' Swallows every typed key, so the value can only come from the list.
         e.Handled = True
     End Sub
@@ -403,7 +403,7 @@ Partial Public Class frmGallevelDPset
         e.Handled = True
     End Sub
 
-    Private Sub cmbCompletion_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbCompletion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCompletion.SelectedIndexChanged
         ' Only index 1 (direct input) shows the number box.
         If cmbCompletion.SelectedIndex = 1 Then '직접입력
             lblComInput.Visible = True
@@ -418,7 +418,7 @@ Partial Public Class frmGallevelDPset
     ''' Typed keys other than Backspace and the digits 0 to 9 (Chr(48) to Chr(57)) are rejected, so
     ''' the box accepts whole numbers only from the keyboard.
     ''' </summary>
-    Private Sub txtComInput_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtComInput_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtComInput.KeyPress
         If Not (e.KeyChar = Convert.ToChar(System.Windows.Forms.Keys.Back) _
             Or (e.KeyChar > Chr(47) And e.KeyChar < Chr(58))) Then
 
@@ -437,7 +437,7 @@ Partial Public Class frmGallevelDPset
         End If
     End Sub
 
-    Private Sub chkUseGita_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkUseGita_CheckedChanged(sender As Object, e As EventArgs) Handles chkAdVideo.CheckedChanged, chkAdimg.CheckedChanged
         ' Video and image advertising are mutually exclusive: exactly one of the two panels is
         ' editable.
         If chkAdVideo.Checked = True Then
@@ -559,7 +559,7 @@ Partial Public Class frmGallevelDPset
 
     End Sub
 
-    Private Sub addPlaylist_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub addPlaylist_Click(sender As System.Object, e As System.EventArgs) Handles addPlaylist.Click
         Dim ofd As New OpenFileDialog
         ofd.Multiselect = False
         If (ofd.ShowDialog = Windows.Forms.DialogResult.OK) Then
@@ -572,7 +572,7 @@ Partial Public Class frmGallevelDPset
         End If
     End Sub
 
-    Private Sub addPlaylist2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub addPlaylist2_Click(sender As System.Object, e As System.EventArgs) Handles addPlaylist2.Click
         Dim ofd As New OpenFileDialog
         ofd.Multiselect = False
         If (ofd.ShowDialog = Windows.Forms.DialogResult.OK) Then
@@ -588,7 +588,7 @@ Partial Public Class frmGallevelDPset
     ''' Name, for example btnVimgPath3 gives 3. Names must therefore end in a digit from 1 to 5, or
     ''' the lookups below return Nothing.
     ''' </summary>
-    Private Sub ImgPath(sender As System.Object, e As System.EventArgs)
+    Private Sub ImgPath(sender As System.Object, e As System.EventArgs) Handles btnVimgPath1.Click, btnVimgPath2.Click, btnVimgPath3.Click, btnVimgPath4.Click, btnVimgPath5.Click
         Dim ofd As New OpenFileDialog
         ofd.Filter = "PNG|*.png|JPG|*.jpg|BMP|*.bmp"
         ' The dialog result is not checked. On cancel, FileName is empty, so the slot's path box
@@ -656,28 +656,28 @@ Partial Public Class frmGallevelDPset
                 Return Nothing
         End Select
     End Function
-    Private Sub btnVideoVol_Click(sender As Object, e As EventArgs)
+    Private Sub btnVideoVol_Click(sender As Object, e As EventArgs) Handles btnVideoVol.Click
         ' Only the in-memory settings change here. Nothing is written to the database.
         Me._jdpSettings.VideoVolume = Me.sldVideoVol.Value
     End Sub
 
-    Private Sub btnVimgDel1_Click(sender As Object, e As EventArgs)
+    Private Sub btnVimgDel1_Click(sender As Object, e As EventArgs) Handles btnVimgDel1.Click
         VimgDel(1)
     End Sub
 
-    Private Sub btnVimgDel2_Click(sender As Object, e As EventArgs)
+    Private Sub btnVimgDel2_Click(sender As Object, e As EventArgs) Handles btnVimgDel2.Click
         VimgDel(2)
     End Sub
 
-    Private Sub btnVimgDel3_Click(sender As Object, e As EventArgs)
+    Private Sub btnVimgDel3_Click(sender As Object, e As EventArgs) Handles btnVimgDel3.Click
         VimgDel(3)
     End Sub
 
-    Private Sub btnVimgDel4_Click(sender As Object, e As EventArgs)
+    Private Sub btnVimgDel4_Click(sender As Object, e As EventArgs) Handles btnVimgDel4.Click
         VimgDel(4)
     End Sub
 
-    Private Sub btnVimgDel5_Click(sender As Object, e As EventArgs)
+    Private Sub btnVimgDel5_Click(sender As Object, e As EventArgs) Handles btnVimgDel5.Click
         VimgDel(5)
     End Sub
 

@@ -786,6 +786,7 @@ Partial Class frmGallevelDPset
         Me.cmbWeibguChoice.DisplayMember = "Text"
         Me.cmbWeibguChoice.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.cmbWeibguChoice.FormattingEnabled = True
+        Me.cmbWeibguChoice.Items.AddRange(New Object() {"0  전체", "1  입원", "2  외래"})
         Me.cmbWeibguChoice.ItemHeight = 15
         Me.cmbWeibguChoice.Location = New System.Drawing.Point(10, 67)
         Me.cmbWeibguChoice.Name = "cmbWeibguChoice"

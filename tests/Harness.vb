@@ -91,9 +91,54 @@ Public Module Ui
         Dim said = Run(Function() String.Join(" ", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                        Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box)))))
         Run(Sub() box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick())
-        WaitUntil(Function() OpenForm("MessageBoxForm") Is Nothing)
+        WaitUntil(Function() Not Application.OpenForms.Cast(Of Form).Contains(box))
         Return said
     End Function
+
+    ''' <summary>Types text into a control key by key; a key that the control handles is not typed.</summary>
+    Public Sub TypeInto(root As Control, name As String, keys As String)
+        Dim c = Find(Of Control)(root, name)
+        Run(Sub()
+                c.Focus()
+                For Each key As Char In keys
+                    Dim e As New KeyPressEventArgs(key)
+                    c.GetType().GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+                    If Not e.Handled Then c.Text &= key
+                Next
+            End Sub)
+    End Sub
+
+    ''' <summary>Picks an item of a combo box as a user does.</summary>
+    Public Sub Pick(root As Control, name As String, item As Object)
+        Dim combo = Find(Of ComboBox)(root, name)
+        Post(Sub() combo.SelectedItem = item)
+        Thread.Sleep(300)
+    End Sub
+
+    Public Function Checked(root As Control, name As String) As Boolean
+        Return Run(Function() Find(Of CheckBox)(root, name).Checked)
+    End Function
+
+    ''' <summary>Opens the setup window as the program does; answers the start's message when one is due.</summary>
+    Public Function OpenSetup(Optional noSettingsMessage As Boolean = True) As Form
+        Post(Sub() Call New GallevelDp.frmGallevelDPset().Show())
+        If noSettingsMessage Then Assert.Contains("저장된 설정값이 없습니다", Answer())
+        Return WaitFor(Function() OpenForm("frmGallevelDPset"))
+    End Function
+
+    ''' <summary>Closes every open window, each board by its close button as a user does.</summary>
+    Public Sub CloseAll()
+        If _thread Is Nothing OrElse Not _thread.IsAlive Then Return
+        For Each f In Run(Function() Application.OpenForms.Cast(Of Form).Reverse().ToList())
+            Dim close = Run(Function() f.Controls.Find("btnclose", True).OfType(Of Button).FirstOrDefault())
+            If close IsNot Nothing Then
+                Post(Sub() close.PerformClick())
+                WaitUntil(Function() f.IsDisposed)
+            Else
+                Run(Sub() f.Dispose())
+            End If
+        Next
+    End Sub
 
     Public Function NoMessageBox() As Boolean
         Thread.Sleep(500)
@@ -128,6 +173,30 @@ Public Module Db
         IO.File.WriteAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GallevelDp.ini"),
                              $"server=localhost{vbLf}port=3306{vbLf}user=gallevel{vbLf}password=gallevel{vbLf}database={Name}{vbLf}dbetc={dbetc}{vbLf}")
     End Sub
+
+    ''' <summary>Saves a settings row for a computer: plain defaults, then the columns and values given.</summary>
+    Public Sub SaveSettings(computer As String, ParamArray columnsAndValues As Object())
+        Dim row As New Dictionary(Of String, Object) From {
+            {"jdp_computer", computer}, {"jdp_monitor", "0"}, {"jdp_usedp", "1"}, {"jdp_dpway", "0"}, {"jdp_bigo", "0"},
+            {"jdp_rotation", "0"}, {"jdp_rspeed", "0"}, {"jdp_nameprotect", "0"}, {"jdp_annespeed", "100"}, {"jdp_annefbold", "1"},
+            {"jdp_annefsize", "30"}, {"jdp_annefont", "NanumGothic"}, {"jdp_annement", "안내"}, {"jdp_etc1", ""}, {"jdp_etc2", "0"},
+            {"jdp_etc3", ""}, {"jdp_etc4", ""}, {"jdp_etc5", ""}, {"jdp_advideopath1", ""}, {"jdp_advideofile1", ""},
+            {"jdp_advideopath2", ""}, {"jdp_advideofile2", ""}, {"jdp_videovolume", "50"}, {"jdp_adimgchgspeed", "1"}}
+        For i As Integer = 0 To columnsAndValues.Length - 1 Step 2
+            row(CStr(columnsAndValues(i))) = columnsAndValues(i + 1)
+        Next
+        Exec($"REPLACE INTO jiwondp ({String.Join(", ", row.Keys)}) VALUES ({String.Join(", ", row.Keys.Select(Function(k, i) "@p" & i))})", row.Values.ToArray())
+    End Sub
+
+    Public Function Png(color As Color) As Byte()
+        Using bmp As New Bitmap(4, 4), ms As New IO.MemoryStream()
+            Using g = Graphics.FromImage(bmp)
+                g.Clear(color)
+            End Using
+            bmp.Save(ms, Imaging.ImageFormat.Png)
+            Return ms.ToArray()
+        End Using
+    End Function
 
     Public Sub Exec(sql As String, ParamArray values As Object())
         Using con = Connect(), cmd As New MySqlCommand(sql, con)

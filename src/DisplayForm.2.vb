@@ -40,6 +40,8 @@ Partial Public Class DisplayForm
         fontset()
         showDaegiDisplay(Config.usedp)
         AnneSet()
+        ' Disposed once Show has returned: Mono cannot finish showing a form disposed in its Load.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
 
     End Sub
 
@@ -110,6 +112,7 @@ Partial Public Class DisplayForm
                 End If
             Next
             Timer2.Start()
+            Exit Sub
         End If
 
         displayInit()
@@ -431,16 +434,14 @@ Partial Public Class DisplayForm
     Private Sub frmJDPGallevel20_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
-                ' Ends the banner loop so AnneSet can return before the form is disposed.
+                ' Ends the banner loop so AnneSet returns and Load disposes the form.
                 escExit = True
                 System.Windows.Forms.Cursor.Show()
-                Me.Dispose()
         End Select
     End Sub
 
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
-        ' Must be set before Dispose so the banner loop stops.
+        ' Stops the banner loop; Load then disposes the form.
         escExit = True
-        Me.Dispose()
     End Sub
 End Class

@@ -26,6 +26,8 @@ Partial Public Class SurgeryBoardForm
         fontset()
         showDaegiDisplay()
         AnneSet()
+        ' Disposed once Show has returned: Mono cannot finish showing a form disposed in its Load.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
 
     End Sub
 

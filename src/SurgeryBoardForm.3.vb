@@ -100,11 +100,9 @@ Partial Public Class SurgeryBoardForm
             Case Windows.Forms.Keys.Escape
                 escExit = True
                 Cursor.Show()
-                Me.Dispose()
         End Select
     End Sub
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
         Me.escExit = True
-        Me.Dispose()
     End Sub
 End Class

@@ -25,6 +25,8 @@ Public Class SurgeryStatusForm
         fontset()
         Call showDaegiDisplay()
         AnneSet()
+        ' Disposed once Show has returned: Mono cannot finish showing a form disposed in its Load.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
     End Sub
     Private Sub showDaegiDisplay()   ' 화면
         Dim msg As String
@@ -247,9 +249,8 @@ Public Class SurgeryStatusForm
     End Sub
 
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
-        ' escExit is set before Dispose so that the ticker loop in AnneSet ends.
+        ' Ends the ticker loop in AnneSet; Load then disposes the form.
         escExit = True
-        Me.Dispose()
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         lblTime.Text = Format(Date.Now, FormatDateTime(Date.Now, DateFormat.LongTime))
@@ -260,7 +261,6 @@ Public Class SurgeryStatusForm
             Case (Keys.Escape)
                 escExit = True
                 Windows.Forms.Cursor.Show()
-                Me.Dispose()
         End Select
     End Sub
 

@@ -48,6 +48,8 @@ Public Class frmJDPGallevel10
         ' run until the board is closed. The first query and Timer2 must start before it.
         showDaegiDisplay(CInt(JDPst.usedp))
         AnneSet()
+        ' Disposed once Show has returned: Mono cannot finish showing a form disposed in its Load.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
 
     End Sub
 
@@ -409,17 +411,14 @@ Public Class frmJDPGallevel10
     Private Sub frmJDPGallevel10_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
-                ' escExit must be set before Dispose so that the AnneSet loop stops on its next
-                ' check.
+                ' Stops the AnneSet loop on its next check; Load then disposes the form.
                 escExit = True
                 Cursor.Show()
-                Me.Dispose()
         End Select
     End Sub
 
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
         escExit = True
-        Me.Dispose()
     End Sub
 
 End Class

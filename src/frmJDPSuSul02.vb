@@ -31,6 +31,8 @@ Public Class frmJDPSuSul02
         ' closed. Anything placed after it in Load would not run while the board is up.
         showDaegiDisplay()
         AnneSet()
+        ' Disposed once Show has returned: Mono cannot finish showing a form disposed in its Load.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
     End Sub
     Private Sub showDaegiDisplay()
         Dim strSql As String
@@ -282,9 +284,8 @@ Public Class frmJDPSuSul02
         Loop Until escExit = True
     End Sub
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
-        ' escExit is set before Dispose so the ticker loop in AnneSet ends.
+        ' Ends the ticker loop in AnneSet; Load then disposes the form.
         escExit = True
-        Me.Dispose()
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
@@ -297,7 +298,6 @@ Public Class frmJDPSuSul02
             Case Keys.Escape
                 escExit = True
                 Cursor.Show()
-                Me.Dispose()
         End Select
     End Sub
     ''' <summary>

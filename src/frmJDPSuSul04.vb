@@ -29,6 +29,8 @@ Public Class frmJDPSuSul04
         showDaegiDisplay()
         AdUse(JDPst.AdChoice)
         AnneSet()
+        ' Disposed once Show has returned: Mono cannot finish showing a form disposed in its Load.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
     End Sub
 
     Dim rotationNum As Integer
@@ -195,16 +197,14 @@ Public Class frmJDPSuSul04
         showDaegiDisplay()
     End Sub
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
-        ' escExit must be set before Dispose so the scroll loop in AnneSet ends on its next check.
+        ' Ends the scroll loop in AnneSet on its next check; Load then disposes the form.
         escExit = True
-        Me.Dispose()
     End Sub
     Private Sub frmJDPSuSul04_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 escExit = True
                 Cursor.Show()
-                Me.Dispose()
         End Select
     End Sub
     Private Sub AnneSet()

@@ -27,12 +27,6 @@ Public Module Ui
         ready.WaitOne()
     End Sub
 
-    Public ReadOnly Property UiThreadAlive As Boolean
-        Get
-            Return _thread.IsAlive
-        End Get
-    End Property
-
     ''' <summary>Runs f on the UI thread and returns its value.</summary>
     Public Function Run(Of T)(f As Func(Of T)) As T
         Start()
@@ -45,10 +39,33 @@ Public Module Ui
     End Sub
 
     ''' <summary>Starts a on the UI thread without waiting: for what opens a modal box or a board.</summary>
-    Public Sub Post(a As Action)
+    Public Function Post(a As Action) As WaitHandle
         Start()
-        _anchor.BeginInvoke(a)
+        Dim done As New ManualResetEvent(False)
+        _anchor.BeginInvoke(Sub()
+                                Try
+                                    a()
+                                Catch ex As Exception
+                                    Failures.Add(ex)
+                                Finally
+                                    done.Set()
+                                End Try
+                            End Sub)
+        Return done
+    End Function
+
+    ''' <summary>Waits until what was posted is done, or has opened a window (a message box, a board).</summary>
+    Private Sub Settle(a As Action)
+        Dim windows = Run(Function() Application.OpenForms.Count)
+        Dim done = Post(a)
+        Dim deadline = Date.Now.AddSeconds(10)
+        Do Until done.WaitOne(50) OrElse Run(Function() Application.OpenForms.Count) > windows OrElse Date.Now > deadline
+        Loop
+        Thread.Sleep(100)
     End Sub
+
+    ''' <summary>What the program threw on the UI thread from what was posted.</summary>
+    Public ReadOnly Failures As New List(Of Exception)
 
     Public Function WaitFor(Of T As Class)(f As Func(Of T), Optional seconds As Integer = 30) As T
         Dim deadline = Date.Now.AddSeconds(seconds)
@@ -79,10 +96,9 @@ Public Module Ui
     ''' <summary>Clicks a control as a user does; what the click opens may keep it running.</summary>
     Public Sub Click(root As Control, name As String)
         Dim c = Find(Of Control)(root, name)
-        Post(Sub()
-                 If TypeOf c Is Button Then CType(c, Button).PerformClick() Else c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-             End Sub)
-        Thread.Sleep(300)
+        Settle(Sub()
+                   If TypeOf c Is Button Then CType(c, Button).PerformClick() Else c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+               End Sub)
     End Sub
 
     ''' <summary>Waits for a message box, answers it with the button that reads answer, returns its text.</summary>
@@ -111,8 +127,7 @@ Public Module Ui
     ''' <summary>Picks an item of a combo box as a user does.</summary>
     Public Sub Pick(root As Control, name As String, item As Object)
         Dim combo = Find(Of ComboBox)(root, name)
-        Post(Sub() combo.SelectedItem = item)
-        Thread.Sleep(300)
+        Settle(Sub() combo.SelectedItem = item)
     End Sub
 
     Public Function Checked(root As Control, name As String) As Boolean
@@ -121,8 +136,9 @@ Public Module Ui
 
     ''' <summary>Opens the setup window as the program does; answers the start's message when one is due.</summary>
     Public Function OpenSetup(Optional noSettingsMessage As Boolean = True) As Form
-        Post(Sub() Call New GallevelDp.frmGallevelDPset().Show())
+        Dim shown = Post(Sub() Call New GallevelDp.frmGallevelDPset().Show())
         If noSettingsMessage Then Assert.Contains("저장된 설정값이 없습니다", Answer())
+        shown.WaitOne()
         Return WaitFor(Function() OpenForm("frmGallevelDPset"))
     End Function
 
@@ -138,6 +154,26 @@ Public Module Ui
                 Run(Sub() f.Dispose())
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Opens the board that the settings saved for this machine select: starts the setup window,
+    ''' picks this machine, clicks Open.
+    ''' </summary>
+    Public Function OpenBoard(boardName As String, ParamArray settings As Object()) As Form
+        Dim setup = OpenSetup()
+        SaveSettings(ThisPc, settings)
+        Pick(setup, "cmbComputer", OtherPc)
+        Pick(setup, "cmbComputer", ThisPc)
+        Click(setup, "btnOpen")
+        Return WaitFor(Function() OpenForm(boardName))
+    End Function
+
+    ''' <summary>Closes a board by its close button and waits for the setup window to be usable again.</summary>
+    Public Sub CloseBoard(board As Form)
+        Dim setup = Run(Function() OpenForm("frmGallevelDPset"))
+        Click(board, "btnclose")
+        WaitUntil(Function() board.IsDisposed AndAlso Find(Of Control)(setup, "btnOpen").Visible AndAlso Find(Of Control)(setup, "cmbComputer").Enabled)
     End Sub
 
     Public Function NoMessageBox() As Boolean

@@ -134,10 +134,22 @@ Public Class SetupWindowTests
     <Fact>
     Public Sub ExitEndsTheProgram()
         Reset()
-        Dim setup = OpenSetup()
-        Dim ended = False
-        AddHandler Application.ApplicationExit, Sub() ended = True
-        Click(setup, "btnExit")
-        WaitUntil(Function() ended AndAlso setup.IsDisposed AndAlso Application.OpenForms.Count = 0)
+        OpenSetup()
+        CloseAll()
+        SaveSettings(ThisPc)
+        Dim program = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", "GallevelDp.exe") With {
+            .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, .UseShellExecute = False})
+        Try
+            Dim exitButton As String = Nothing
+            Do While exitButton Is Nothing AndAlso Not program.HasExited
+                Dim windows = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("bash", "-c 'for w in $(xdotool search --onlyvisible --name .); do echo $w $(xdotool getwindowname $w); done'") With {
+                    .UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+                exitButton = windows.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(w) w.EndsWith(" 종료")).Select(Function(w) w.Split(" "c)(0)).FirstOrDefault()
+            Loop
+            Diagnostics.Process.Start("xdotool", $"mousemove --window {exitButton} 10 10 click 1").WaitForExit()
+            Assert.True(program.WaitForExit(20000))
+        Finally
+            If Not program.HasExited Then program.Kill()
+        End Try
     End Sub
 End Class

@@ -41,9 +41,9 @@ Partial Public Class frmGallevelDPset
     End Sub
     ''' <summary>
     ''' With ii = 0, closes the board form that matches the current department and layout
-    ''' checkboxes, then resets the buttons and tabs to the editing state. Any other ii only resets
-    ''' the controls. The checkboxes must still describe the open board when this runs, because they
-    ''' alone decide which form is disposed.
+    ''' checkboxes (escExit ends its loop, and its Load disposes it), then resets the buttons and
+    ''' tabs to the editing state. Any other ii only resets the controls. The checkboxes must still
+    ''' describe the open board when this runs, because they alone decide which form is closed.
     ''' </summary>
     Private Sub init(Optional ii As Integer = 0)
         If ii = 0 Then
@@ -51,19 +51,19 @@ Partial Public Class frmGallevelDPset
             ' departments use only the 10 and 20 forms.
             If chkUseOper.Checked = True Then
                 If chkDpway5.Checked = True Then
-                    _surgeryForm1.Dispose()
+                    _surgeryForm1.escExit = True
                 ElseIf chkDpway7.Checked = True Then
-                    _surgeryForm2.Dispose()
+                    _surgeryForm2.escExit = True
                 ElseIf chkDpway10.Checked = True Then
-                    _surgeryForm3.Dispose()
+                    _surgeryForm3.escExit = True
                 ElseIf chkDpway20.Checked = True Then
-                    _surgeryForm4.Dispose()
+                    _surgeryForm4.escExit = True
                 End If
             Else
                 If chkDpway10.Checked = True Then
-                    _guidanceForm10.Dispose()
+                    _guidanceForm10.escExit = True
                 ElseIf chkDpway20.Checked = True Then
-                    _guidanceForm20.Dispose()
+                    _guidanceForm20.escExit = True
                 End If
             End If
 

@@ -162,12 +162,17 @@ Public Module Ui
     ''' </summary>
     Public Function OpenBoard(boardName As String, ParamArray settings As Object()) As Form
         Dim setup = OpenSetup()
-        SaveSettings(ThisPc, settings)
-        Pick(setup, "cmbComputer", OtherPc)
-        Pick(setup, "cmbComputer", ThisPc)
+        ShowSaved(setup, settings)
         Click(setup, "btnOpen")
         Return WaitFor(Function() OpenForm(boardName))
     End Function
+
+    ''' <summary>Saves settings for this machine, then picks the other computer and this one again.</summary>
+    Public Sub ShowSaved(setup As Form, ParamArray settings As Object())
+        SaveSettings(ThisPc, settings)
+        Pick(setup, "cmbComputer", OtherPc)
+        Pick(setup, "cmbComputer", ThisPc)
+    End Sub
 
     ''' <summary>Closes a board by its close button and waits for the setup window to be usable again.</summary>
     Public Sub CloseBoard(board As Form)

@@ -115,9 +115,7 @@ Public Class SetupWindowTests
     Public Sub TheAdTabDeletesAnImageAtOnceAndSwitchesPanels()
         Reset()
         Dim setup = OpenSetup()
-        SaveSettings(ThisPc, "jdp_dpway", "3", "jdp_etc4", "2", "jdp_adimg2", Png(Color.Green), "jdp_adimg4", Png(Color.Red))
-        Pick(setup, "cmbComputer", OtherPc)
-        Pick(setup, "cmbComputer", ThisPc)
+        ShowSaved(setup, "jdp_dpway", "3", "jdp_etc4", "2", "jdp_adimg2", Png(Color.Green), "jdp_adimg4", Png(Color.Red))
         Click(setup, "tabTabItemAd")
         Assert.NotNull(Run(Function() Find(Of PictureBox)(setup, "pb_adimg2").Image))
 

@@ -5,16 +5,12 @@ Namespace DevComponents.DotNetBar
 
     <Flags>
     Public Enum eBorderSide
-        None = 0
         Left = 1
         Right = 2
-        Top = 4
         Bottom = 8
-        All = 15
     End Enum
 
     Public Enum eBorderType
-        None
         SingleLine
     End Enum
 
@@ -28,10 +24,8 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eColorSchemePart
-        None
         ItemBorder
         ItemText
-        PanelBackground
         PanelBackground2
         PanelBorder
         PanelText
@@ -42,8 +36,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eDotNetBarStyle
-        Office
-        VS
         Office2007
         Office2010
         VS2010
@@ -59,7 +51,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eTabStripStyle
-        Office
         Office2007
     End Enum
 

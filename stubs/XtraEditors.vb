@@ -3,7 +3,6 @@
 Namespace DevExpress.XtraEditors.Controls
 
     Public Enum BorderStyles
-        [Default]
         NoBorder
     End Enum
 

@@ -64,7 +64,7 @@ Public Module Ui
         Thread.Sleep(100)
     End Sub
 
-    ''' <summary>What the program threw on the UI thread from what was posted.</summary>
+    ''' <summary>What the program threw on the UI thread from what was posted; CloseAll fails on it.</summary>
     Public ReadOnly Failures As New List(Of Exception)
 
     Public Function WaitFor(Of T As Class)(f As Func(Of T), Optional seconds As Integer = 30) As T
@@ -154,6 +154,9 @@ Public Module Ui
                 Run(Sub() f.Dispose())
             End If
         Next
+        Dim thrown = String.Join(vbLf, Failures)
+        Failures.Clear()
+        Assert.Equal("", thrown)
     End Sub
 
     ''' <summary>

@@ -190,6 +190,7 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Friend Sub ShowTabs()
+            If _selected < Tabs.Count AndAlso Not Tabs(_selected).Visible Then _selected = Tabs.IndexOf(Tabs.FirstOrDefault(Function(t) t.Visible))
             _header.Controls.Clear()
             For i As Integer = 0 To Tabs.Count - 1
                 Dim item As TabItem = Tabs(i), index As Integer = i

@@ -95,6 +95,9 @@ Public Class SetupWindowTests
         Click(setup, "chkUseOper")
         Click(setup, "chkDpway20")
         Assert.True(Run(Function() setup.Controls.Find("tabTabItemAd", True).Any()))
+        Click(setup, "tabTabItemAd")
+        Pick(setup, "cmbComputer", OtherPc)
+        Assert.True(Run(Function() Find(Of Control)(setup, "TabControlPanel1").Visible AndAlso Not Find(Of Control)(setup, "TabControlPanel2").Visible))
 
         Click(setup, "chkUseRadiCT")
         Assert.True(Run(Function() Find(Of Control)(setup, "cmbGallevelCode").Visible))

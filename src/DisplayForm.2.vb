@@ -120,7 +120,8 @@ Partial Public Class DisplayForm
         Dim gallevelCnt As Integer = 0
         ' Shows at most 20 rows starting at currentIndex. With 45 rows and currentIndex 40, rows
         ' 40 to 44 fill slots 1 to 5 and the rest stay blank from displayInit. If the list shrank
-        ' below currentIndex, the loop runs zero times and the index resets below.
+        ' to currentIndex or below, the first page is shown again.
+        If currentIndex >= RecordSet.Rows.Count Then currentIndex = 0
         For i As Integer = currentIndex To Math.Min(currentIndex + 19, RecordSet.Rows.Count - 1)
             ' 번호 표시
             If i >= 9 Then
@@ -423,7 +424,7 @@ Partial Public Class DisplayForm
     End Function
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(Date.Now, FormatDateTime(Date.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(Date.Now, DateFormat.LongTime)
         lblDate.Text = Format(Date.Now, "yyyy-MM-dd")
     End Sub
 
@@ -442,6 +443,11 @@ Partial Public Class DisplayForm
 
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
         ' Stops the banner loop; Load then disposes the form.
+        escExit = True
+    End Sub
+    Private Sub DisplayForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' A system close ends the loop as the close button does, and Load then disposes the form.
+        e.Cancel = e.CloseReason = CloseReason.UserClosing
         escExit = True
     End Sub
 End Class

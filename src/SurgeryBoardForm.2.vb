@@ -68,7 +68,7 @@ Partial Public Class SurgeryBoardForm
         If toMINUTE = 0 Then
             ' This closing parenthesis ends the op_gubun group opened above. Both branches must
             ' close it, or the statement is malformed.
-            selQuery = selQuery & ") AND op_gubun <> '5' "
+            selQuery = selQuery & ") AND op_gubun <> '5' ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun "
         Else
             ' Finished cases (op_gubun 5) are kept only while op_etime is later than now plus
             ' toMINUTE. The comparison works on zero-padded HHmm strings, so at 14:20 with -30 the
@@ -76,7 +76,7 @@ Partial Public Class SurgeryBoardForm
             selQuery = selQuery & String.Format(" or                 
                 (op_gubun = '5' AND op_etime > '{0}')) 
                 ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun",
-               System.DateTime.Now.AddMinutes(toMINUTE).ToString("HHmm"))
+               If(System.DateTime.Now.AddMinutes(toMINUTE) < Date.Today, "", System.DateTime.Now.AddMinutes(toMINUTE).ToString("HHmm")))
         End If
 
         gujoRS = My_SELECT(myCon, selQuery, WSREC.DBDir)
@@ -92,8 +92,8 @@ Partial Public Class SurgeryBoardForm
         Dim myIndex As Integer
         myIndex = 0
         ' Shows at most DISPLAY_ROW_COUNT rows starting at currentIndex. If the row count has
-        ' dropped below currentIndex since the last page, the loop runs zero times, the page stays
-        ' blank, and the index wraps below.
+        ' dropped to currentIndex or below since the last page, the first page is shown again.
+        If currentIndex >= gujoRS.Rows.Count Then currentIndex = 0
         For i = currentIndex To Math.Min(currentIndex + DISPLAY_ROW_COUNT - 1, gujoRS.Rows.Count - 1)
             JinName(myIndex + 1).Text = gujoRS.Rows(i).Item("op_doctorname")
             If Config.nameprotect = "0" Then

@@ -89,7 +89,7 @@ Partial Public Class SurgeryBoardForm
         Loop Until escExit = True
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(Date.Now, FormatDateTime(Date.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(Date.Now, DateFormat.LongTime)
         lblDate.Text = Format(Date.Now, "yyyy-MM-dd")
     End Sub
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
@@ -104,5 +104,10 @@ Partial Public Class SurgeryBoardForm
     End Sub
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
         Me.escExit = True
+    End Sub
+    Private Sub SurgeryBoardForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' A system close ends the loop as the close button does, and Load then disposes the form.
+        e.Cancel = e.CloseReason = CloseReason.UserClosing
+        escExit = True
     End Sub
 End Class

@@ -59,16 +59,15 @@ Public Class SurgeryStatusForm
                 op_gubun = '3' or
                 op_gubun = '4' ", finishingDate, finishingDate, finishingDate)
 
-        ' Both branches close the op_gubun group opened above. Only this branch appends the ORDER
-        ' BY.
+        ' Both branches close the op_gubun group opened above and append the ORDER BY.
         If finMinute = 0 Then
-            msg = msg & ") AND op_gubun <> '5' "
+            msg = msg & ") AND op_gubun <> '5' ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun "
         Else
             ' op_etime is compared as an HHmm string, so the comparison follows text order within
             ' one day.
             msg = msg & String.Format(" or                 
                 (op_gubun = '5' AND op_etime > '{0}')) 
-                ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun", Date.Now.AddMinutes(finMinute).ToString("HHmm"))
+                ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun", If(Date.Now.AddMinutes(finMinute) < Date.Today, "", Date.Now.AddMinutes(finMinute).ToString("HHmm")))
         End If
 
         Dt1 = modCommon.My_SELECT(modCommon.myCon, msg, modCommon.WSREC.DBDir)
@@ -83,6 +82,7 @@ Public Class SurgeryStatusForm
 
         Call displayInit()
         idx = 0
+        If currentIndex >= Dt1.Rows.Count Then currentIndex = 0
         ' A page holds at most five rows, so idx stays in 0..4 and the label helpers always get
         ' 1..5.
         For I = currentIndex To Math.Min(currentIndex + 4, Dt1.Rows.Count - 1)
@@ -252,8 +252,13 @@ Public Class SurgeryStatusForm
         ' Ends the ticker loop in AnneSet; Load then disposes the form.
         escExit = True
     End Sub
+    Private Sub SurgeryStatusForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' A system close ends the loop as the close button does, and Load then disposes the form.
+        e.Cancel = e.CloseReason = CloseReason.UserClosing
+        escExit = True
+    End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(Date.Now, FormatDateTime(Date.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(Date.Now, DateFormat.LongTime)
         lblDate.Text = Format(Date.Now, "yyyy-MM-dd")
     End Sub
     Private Sub frmJDPSuSul01_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown

@@ -267,7 +267,9 @@ Partial Public Class frmGallevelDPset
 
         If Not img Is Nothing Then
             ' Copying into a new Bitmap re-encodes the image as PNG whatever its source format.
-            imgStr = Blob_To_Str(ImageToBytes(New Bitmap(img), System.Drawing.Imaging.ImageFormat.Png))
+            Using bmp As New Bitmap(img)
+                imgStr = Blob_To_Str(ImageToBytes(bmp, System.Drawing.Imaging.ImageFormat.Png))
+            End Using
         Else
             ' imgname is placed as a column name without escaping, so callers pass only the five
             ' jdp_adimg names handled by the Select Case above.

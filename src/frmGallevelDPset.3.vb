@@ -35,7 +35,7 @@ Partial Public Class frmGallevelDPset
             For Each DRow As DataRow In Dt1.Rows
                 JDPst.monitor = DRow("jdp_monitor")
                 JDPst.usedp = DRow("jdp_usedp")
-                JDPst.dpway = DRow("jdp_usedp")
+                JDPst.dpway = DRow("jdp_dpway")
                 JDPst.nameprotect = DRow("jdp_nameprotect")
                 JDPst.bigo = DRow("jdp_bigo")
                 JDPst.rotation = DRow("jdp_rotation")

@@ -599,7 +599,9 @@ Partial Public Class frmGallevelDPset
         Me.txtVimgpath(num).Text = ofd.FileName
 
         If Me.txtVimgpath(num).Text <> "" Then
-            ' Image.FromFile keeps the file open while the image is in use.
+            ' Image.FromFile keeps the file open while the image is in use, so the slot's former
+            ' image is disposed first.
+            Me.pbAdImg(num).Image?.Dispose()
             Me.pbAdImg(num).Image = Image.FromFile(ofd.FileName)
         End If
 
@@ -686,6 +688,7 @@ Partial Public Class frmGallevelDPset
     ''' column name is built from num, for example 3 gives jdp_adimg3.
     ''' </summary>
     Private Sub VimgDel(num As Integer)
+        Me.pbAdImg(num).Image?.Dispose()
         Me.pbAdImg(num).Image = Nothing
         Me.txtVimgpath(num).Text = ""
         Dim computer As Object = Me.cmbComputer.SelectedItem

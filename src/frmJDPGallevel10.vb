@@ -129,6 +129,7 @@ Public Class frmJDPGallevel10
         ' Each call shows one page of up to 10 rows, starting at currentIndex. The row counter
         ' maps the page onto the labels 1 to 10.
         Dim row As Integer = 0
+        If currentIndex >= dt.Rows.Count Then currentIndex = 0
         ' 현재 인덱스부터 최대 10개의 항목 처리
         For i As Integer = currentIndex To Math.Min(currentIndex + 9, dt.Rows.Count - 1)
             ' 주어진 대기 번호 출력
@@ -398,7 +399,7 @@ Public Class frmJDPGallevel10
 
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(Date.Now, FormatDateTime(Date.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(Date.Now, DateFormat.LongTime)
         lblDate.Text = Format(Date.Now, "yyyy-MM-dd")
     End Sub
 
@@ -418,6 +419,11 @@ Public Class frmJDPGallevel10
     End Sub
 
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
+        escExit = True
+    End Sub
+    Private Sub frmJDPGallevel10_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' A system close ends the loop as the close button does, and Load then disposes the form.
+        e.Cancel = e.CloseReason = CloseReason.UserClosing
         escExit = True
     End Sub
 

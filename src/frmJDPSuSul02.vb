@@ -70,15 +70,15 @@ Public Class frmJDPSuSul02
         ' The closing parenthesis ends the op_gubun group. In the other branch it is closed after
         ' the op_gubun '5' clause instead.
         If timeGap = 0 Then
-            strSql = strSql & ") AND op_gubun <> '5' "
+            strSql = strSql & ") AND op_gubun <> '5' ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun "
         Else
 
             ' op_etime is compared as a 4-digit HHmm string. At 14:10 with a 30-minute gap, rows
-            ' with op_etime > '1340' are kept. Just after midnight the subtraction wraps, so 00:10
-            ' gives '2340'. The ORDER BY is only appended in this branch.
+            ' with op_etime > '1340' are kept. A cutoff that falls before midnight gives '', so at
+            ' 00:10 every row finished today is kept.
             strSql = strSql & String.Format(" or                 
                 (op_gubun = '5' AND op_etime > '{0}')) 
-                ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun", Date.Now.AddMinutes(timeGap).ToString("HHmm"))
+                ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun", If(Date.Now.AddMinutes(timeGap) < Date.Today, "", Date.Now.AddMinutes(timeGap).ToString("HHmm")))
 
         End If
 
@@ -99,7 +99,8 @@ Public Class frmJDPSuSul02
 
         ' Pages of seven are shown. With 17 rows the pages are 0-6, 7-13 and 14-16, then
         ' currentIndex becomes 21, which is at least 17, so it resets to 0. If the row count
-        ' shrank below currentIndex, the page shows blank once before resetting.
+        ' shrank to currentIndex or below, the first page is shown again.
+        If currentIndex >= DR.Rows.Count Then currentIndex = 0
         For i = currentIndex To Math.Min(currentIndex + DISPLAY_ROW_COUNT - 1, DR.Rows.Count - 1)
             JinName(row + 1).Text = DR.Rows(i).Item("op_doctorname")
             If JDPst.nameprotect = "0" Then '환자이름전환설정(전폭)
@@ -287,9 +288,14 @@ Public Class frmJDPSuSul02
         ' Ends the ticker loop in AnneSet; Load then disposes the form.
         escExit = True
     End Sub
+    Private Sub frmJDPSuSul02_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' A system close ends the loop as the close button does, and Load then disposes the form.
+        e.Cancel = e.CloseReason = CloseReason.UserClosing
+        escExit = True
+    End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Me.lblTime.Text = Format(Date.Now, FormatDateTime(Date.Now, DateFormat.LongTime))
+        Me.lblTime.Text = FormatDateTime(Date.Now, DateFormat.LongTime)
         Me.lblDate.Text = Format(Date.Now, "yyyy-MM-dd")
     End Sub
 

@@ -93,10 +93,10 @@ Public Class frmJDPSuSul04
             ndate = ndate.AddMinutes(hmStep)
             ' HHmm text is compared as a string, which orders correctly only because both sides
             ' are fixed-width. At 14:10 with hmStep -30 this gives "1340".
-            Dim tmpEtime = ndate.ToString("HHmm")
+            Dim tmpEtime = If(ndate < Date.Today, "", ndate.ToString("HHmm"))
             ndate = Date.Now
             ndate = ndate.AddMinutes(hmStep)
-            Dim tmpHetime = ndate.ToString("HHmm")
+            Dim tmpHetime = If(ndate < Date.Today, "", ndate.ToString("HHmm"))
 
             m_sql = String.Format(m_sql, tmpEtime, tmpHetime)
 
@@ -116,10 +116,10 @@ Public Class frmJDPSuSul04
         d_Row = 0
 
         ' 데이터 범위 계산 (현재 인덱스부터 10개 또는 남은 행만큼)
+        If currentIndex >= okdt.Rows.Count Then currentIndex = 0
         Dim startIdx As Integer = currentIndex
         ' With 23 rows the pages are 0-9, 10-19 and 20-22, and then the index wraps. If the row
-        ' count has dropped to currentIndex or below, the loop runs zero times, this tick shows an
-        ' empty board, and the index resets.
+        ' count has dropped to currentIndex or below, the first page is shown again.
         Dim endIdx As Integer = Math.Min(currentIndex + DISPLAY_ROW_COUNT - 1, okdt.Rows.Count - 1)
 
         For rr As Integer = startIdx To endIdx
@@ -189,7 +189,7 @@ Public Class frmJDPSuSul04
 
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(DateTime.Now, FormatDateTime(DateTime.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(DateTime.Now, DateFormat.LongTime)
         lblDate.Text = Format(DateTime.Now, "yyyy-MM-dd")
     End Sub
 
@@ -198,6 +198,11 @@ Public Class frmJDPSuSul04
     End Sub
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
         ' Ends the scroll loop in AnneSet on its next check; Load then disposes the form.
+        escExit = True
+    End Sub
+    Private Sub frmJDPSuSul04_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' A system close ends the loop as the close button does, and Load then disposes the form.
+        e.Cancel = e.CloseReason = CloseReason.UserClosing
         escExit = True
     End Sub
     Private Sub frmJDPSuSul04_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown

@@ -35,6 +35,9 @@ Public Class SetupWindowTests
 
         Dim png1 = Png(Color.Red), png3 = Png(Color.Blue)
         Exec("UPDATE jiwondp SET jdp_adimg1 = @p0, jdp_adimg3 = @p1", png1, png3)
+        Click(setup, "btnSave")
+        Answer("Yes")
+        Assert.Contains("저장되었습니다", Answer())
         Pick(setup, "cmbComputer", OtherPc)
         Assert.True(Checked(setup, "chkUseGumsa"))
         Pick(setup, "cmbComputer", ThisPc)

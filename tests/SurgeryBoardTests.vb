@@ -94,15 +94,17 @@ Public Class SurgeryBoardTests
     <InlineData("SurgeryStatusForm", "0")>
     <InlineData("frmJDPSuSul02", "1")>
     <InlineData("SurgeryBoardForm", "2")>
-    Public Sub NoFinishedRowWithoutCompletionMinutes(boardName As String, dpway As String)
+    Public Sub NoFinishedRowWithoutCompletionMinutesInTimeOrder(boardName As String, dpway As String)
         Reset()
         Operation(0, "5", Date.Now.ToString("HHmm"))
+        Operation(2, "3")
         Operation(1, "3")
 
         Dim board = OpenBoard(boardName, "jdp_dpway", dpway, "jdp_etc2", "0")
         WaitUntil(Function() Cell(board, "lblJinName", 1) = "의사01")
         Assert.Equal("홍길동", Cell(board, "lblPname", 1))
-        Assert.Equal("", Cell(board, "lblJinName", 2))
+        Assert.Equal("의사02", Cell(board, "lblJinName", 2))
+        Assert.Equal("", Cell(board, "lblJinName", 3))
         CloseBoard(board)
     End Sub
 End Class

@@ -99,7 +99,7 @@ Public Class WaitingBoardTests
     End Sub
 
     <Fact>
-    Public Sub EndClosesTheBoardAndUnlocksTheSetupWindow()
+    Public Sub EndOrASystemCloseEndsTheBoardAndUnlocksTheSetupWindow()
         Reset()
         Dim setup = OpenSetup()
         ShowSaved(setup, "jdp_usedp", "0", "jdp_dpway", "2")
@@ -111,5 +111,12 @@ Public Class WaitingBoardTests
         Assert.True(opened.WaitOne(10000))
         WaitUntil(Function() board.IsDisposed AndAlso Find(Of Control)(setup, "btnOpen").Visible AndAlso Find(Of Control)(setup, "btnSave").Enabled AndAlso
                       Find(Of Control)(setup, "cmbComputer").Enabled AndAlso Not Find(Of Control)(setup, "btndpend").Enabled)
+
+        ' A system close ends the board as its close button does.
+        opened = Post(Sub() open.PerformClick())
+        board = WaitFor(Function() OpenForm("frmJDPGallevel10"))
+        Run(Sub() board.Close())
+        Assert.True(opened.WaitOne(10000))
+        WaitUntil(Function() board.IsDisposed AndAlso Find(Of Control)(setup, "btnOpen").Visible AndAlso Find(Of Control)(setup, "cmbComputer").Enabled)
     End Sub
 End Class

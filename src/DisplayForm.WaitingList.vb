@@ -3,7 +3,7 @@ Imports pelnodexModCommon.modCommon
 Partial Public Class DisplayForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmJDPGallevel20_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DisplayForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblTime.ForeColor = Color.White
         lblDate.ForeColor = Color.White
         lblTime.BackColor = Color.Transparent
@@ -432,7 +432,7 @@ Partial Public Class DisplayForm
         showDaegiDisplay(Config.usedp)
     End Sub
 
-    Private Sub frmJDPGallevel20_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub DisplayForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 ' Ends the banner loop so AnneSet returns and Load disposes the form.

@@ -95,7 +95,7 @@ Partial Public Class SurgeryBoardForm
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Call showDaegiDisplay()
     End Sub
-    Private Sub frmJDPSuSul03_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub SurgeryBoardForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Windows.Forms.Keys.Escape
                 escExit = True

@@ -5,7 +5,7 @@ Imports cspVarSetup.modVariable
 Partial Public Class SurgeryBoardForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmGallevelGumsa03_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SurgeryBoardForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblTime.ForeColor = Color.White
         lblDate.ForeColor = Color.White
         lblTime.BackColor = Color.Transparent

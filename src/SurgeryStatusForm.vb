@@ -12,7 +12,7 @@ Public Class SurgeryStatusForm
     Dim maxRotRow As Integer
     Dim currentIndex As Integer = 0
 
-    Private Sub frmGallevelGumsa01_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SurgeryStatusForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblTime.ForeColor = System.Drawing.Color.White
         lblDate.ForeColor = System.Drawing.Color.White
         lblTime.BackColor = Color.Transparent
@@ -261,7 +261,7 @@ Public Class SurgeryStatusForm
         lblTime.Text = FormatDateTime(Date.Now, DateFormat.LongTime)
         lblDate.Text = Format(Date.Now, "yyyy-MM-dd")
     End Sub
-    Private Sub frmJDPSuSul01_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub SurgeryStatusForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case (Keys.Escape)
                 escExit = True

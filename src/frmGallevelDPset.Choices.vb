@@ -437,7 +437,7 @@ Partial Public Class frmGallevelDPset
         End If
     End Sub
 
-    Private Sub chkUseGita_CheckedChanged(sender As Object, e As EventArgs) Handles chkAdVideo.CheckedChanged, chkAdimg.CheckedChanged
+    Private Sub chkAdVideo_CheckedChanged(sender As Object, e As EventArgs) Handles chkAdVideo.CheckedChanged, chkAdimg.CheckedChanged
         ' Video and image advertising are mutually exclusive: exactly one of the two panels is
         ' editable.
         If chkAdVideo.Checked = True Then

@@ -144,7 +144,7 @@ Partial Public Class frmGallevelDPset
         Return retValue
     End Function
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGallevelDPset_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim jdpSettings As modJDPstructure.DisplaySettings = New modJDPstructure.DisplaySettings
 
         EnvironmentSetting() '뷰어 체크에서 설정값 불러오게함.

@@ -14,7 +14,7 @@ Public Class frmJDPSuSul02
     Dim maxRotRow As Integer
     Dim currentIndex As Integer = 0
     Const DISPLAY_ROW_COUNT = 7
-    Private Sub frmGallevelGumsa02_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmJDPSuSul02_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblTime.ForeColor = Color.White
         lblDate.ForeColor = Color.White
         lblTime.BackColor = Color.Transparent

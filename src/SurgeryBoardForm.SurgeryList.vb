@@ -111,19 +111,19 @@ Partial Public Class SurgeryBoardForm
             Select Case gujoRS.Rows(i).Item("op_gubun")
                 Case "1"
                     Progress(myIndex + 1).Text = "수술예약" '수술예정
-                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(CType(154, Byte), CType(154, Byte), CType(154, Byte))
+                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(154, 154, 154)
                 Case "2"
                     Progress(myIndex + 1).Text = "수술대기중"
-                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(CType(60, Byte), CType(60, Byte), CType(244, Byte))
+                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(60, 60, 244)
                 Case "3"
                     Progress(myIndex + 1).Text = "수술중"
-                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(CType(233, Byte), CType(106, Byte), CType(21, Byte))
+                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(233, 106, 21)
                 Case "4"
                     Progress(myIndex + 1).Text = "회복중"
-                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(CType(59, Byte), CType(142, Byte), CType(65, Byte))
+                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(59, 142, 65)
                 Case "5"
                     Progress(myIndex + 1).Text = "완료(병실)"
-                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(CType(80, Byte), CType(163, Byte), CType(158, Byte))
+                    Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(80, 163, 158)
             End Select
 
             myIndex += 1

@@ -114,9 +114,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -143,9 +143,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -168,9 +168,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -196,9 +196,9 @@ Partial Public Class frmGallevelDPset
                         Dim org2 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org2.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org2(1).Bounds.X))
+                                .Location = New Point(org2(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org2(0).Bounds.X))
+                                .Location = New Point(org2(0).Bounds.X)
                             End If
                         End If
 
@@ -269,9 +269,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -296,9 +296,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -325,9 +325,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -350,9 +350,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -378,9 +378,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -403,9 +403,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -431,9 +431,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -456,9 +456,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -485,9 +485,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -510,9 +510,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -539,9 +539,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -564,9 +564,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -593,9 +593,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -618,9 +618,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -647,9 +647,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 
@@ -672,9 +672,9 @@ Partial Public Class frmGallevelDPset
                         Dim org1 As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
                         If org1.Count > 1 Then
                             If chkSingle.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(1).Bounds.X))
+                                .Location = New Point(org1(1).Bounds.X)
                             ElseIf chkDual.Checked Then
-                                .Location = New Point(Convert.ToInt32(org1(0).Bounds.X))
+                                .Location = New Point(org1(0).Bounds.X)
                             End If
                         End If
 

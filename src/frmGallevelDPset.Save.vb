@@ -118,7 +118,7 @@ Partial Public Class frmGallevelDPset
                 jdp.rspeed = CStr(sldDaegi.Value * 100)
             Else
                 jdp.rotation = "0"
-                jdp.rspeed = CStr(0)
+                jdp.rspeed = "0"
             End If
 
             If chkRotation.Checked = True Then
@@ -280,7 +280,7 @@ Partial Public Class frmGallevelDPset
                 ' A NULL column gives DBNull, whose ToString is "", so it falls through to the
                 ' empty literal.
                 If dt.Rows(0)(imgname)?.ToString() <> "" Then
-                    imgStr = Blob_To_Str(CType(dt.Rows(0)(imgname), Byte()))
+                    imgStr = Blob_To_Str(dt.Rows(0)(imgname))
 
                     ' Blob_To_Str may yield " NULL "; the column then gets an empty string
                     ' instead.

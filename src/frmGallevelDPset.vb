@@ -138,9 +138,6 @@ Partial Public Class frmGallevelDPset
             End If
         End If
 
-
-        DT = Nothing
-
         Return retValue
     End Function
 
@@ -302,9 +299,9 @@ Partial Public Class frmGallevelDPset
             If Strings.Left(DR("jdp_etc2"), 1) <> "" Then
                 If cmbCompletion.Visible = True Then
                 Dim myetc2 As String = Strings.Left(DR("jdp_etc2"), 1)
-                If myetc2 = CStr(0) Then
+                If myetc2 = "0" Then
                     cmbCompletion.SelectedIndex = 0
-                ElseIf myetc2 = CStr(1) Then
+                ElseIf myetc2 = "1" Then
                     cmbCompletion.SelectedIndex = 1
                     txtComInput.Text = Mid(DR("jdp_etc2"), 2)
                 End If
@@ -316,11 +313,11 @@ Partial Public Class frmGallevelDPset
             If Strings.Left(DR("jdp_etc3"), 1) <> "" Then
                 If cmbWeibguChoice.Visible = True Then
                 Dim myetc3 As String = Strings.Left(DR("jdp_etc3"), 1)
-                If myetc3 = CStr(0) Then
+                If myetc3 = "0" Then
                     cmbWeibguChoice.SelectedIndex = 0
-                ElseIf myetc3 = CStr(1) Then
+                ElseIf myetc3 = "1" Then
                     cmbWeibguChoice.SelectedIndex = 1
-                ElseIf myetc3 = CStr(2) Then
+                ElseIf myetc3 = "2" Then
                     cmbWeibguChoice.SelectedIndex = 2
                 End If
                 End If

@@ -453,7 +453,7 @@ Public Class frmJDPSuSul04
     Public Sub pb_adimgtime()
         Select Case imgTimechk
             Case 0
-                If Not Convert.ToString(JDPst.adimg1) = Nothing Then
+                If JDPst.adimg1 IsNot Nothing Then
                     For i As Integer = 1 To 5
                         If i = 1 Then
                             Me.pbAdimg(1).Image = JDPst.adimg1
@@ -462,7 +462,7 @@ Public Class frmJDPSuSul04
                             Me.pbAdimg(i).Visible = False
                         End If
                     Next
-                    If Not Convert.ToString(JDPst.adimg2) = Nothing Then
+                    If JDPst.adimg2 IsNot Nothing Then
                         Me.pbAdimg(2).Image = JDPst.adimg2
                         Timer4.Start()
                     Else
@@ -480,7 +480,7 @@ Public Class frmJDPSuSul04
                     pb_adimgtime()
                 End If
             Case 1
-                If Not Convert.ToString(JDPst.adimg2) = Nothing Then
+                If JDPst.adimg2 IsNot Nothing Then
                     For i As Integer = 1 To 5
                         If i = 2 Then
                             Me.pbAdimg(i).Image = JDPst.adimg2
@@ -490,7 +490,7 @@ Public Class frmJDPSuSul04
                         End If
 
                     Next
-                    If Not Convert.ToString(JDPst.adimg3) = Nothing Then
+                    If JDPst.adimg3 IsNot Nothing Then
                         Me.pbAdimg(3).Image = JDPst.adimg3
                         Timer4.Start()
                     Else
@@ -503,7 +503,7 @@ Public Class frmJDPSuSul04
                     pb_adimgtime()
                 End If
             Case 2
-                If Not Convert.ToString(JDPst.adimg3) = Nothing Then
+                If JDPst.adimg3 IsNot Nothing Then
                     For i As Integer = 1 To 5
                         If i = 3 Then
                             Me.pbAdimg(i).Image = JDPst.adimg3
@@ -514,7 +514,7 @@ Public Class frmJDPSuSul04
 
                     Next
 
-                    If Not Convert.ToString(JDPst.adimg4) = Nothing Then
+                    If JDPst.adimg4 IsNot Nothing Then
                         Me.pbAdimg(4).Image = JDPst.adimg4
                         Timer4.Start()
                     Else
@@ -527,7 +527,7 @@ Public Class frmJDPSuSul04
                     pb_adimgtime()
                 End If
             Case 3
-                If Not Convert.ToString(JDPst.adimg4) = Nothing Then
+                If JDPst.adimg4 IsNot Nothing Then
                     For i As Integer = 1 To 5
                         If i = 4 Then
                             Me.pbAdimg(i).Image = JDPst.adimg4
@@ -537,7 +537,7 @@ Public Class frmJDPSuSul04
                         End If
 
                     Next
-                    If Not Convert.ToString(JDPst.adimg5) = Nothing Then
+                    If JDPst.adimg5 IsNot Nothing Then
                         Me.pbAdimg(5).Image = JDPst.adimg5
                         Timer4.Start()
                     Else
@@ -550,7 +550,7 @@ Public Class frmJDPSuSul04
                     pb_adimgtime()
                 End If
             Case 4
-                If Not Convert.ToString(JDPst.adimg5) = Nothing Then
+                If JDPst.adimg5 IsNot Nothing Then
                     For i As Integer = 1 To 5
                         If i = 5 Then
                             Me.pbAdimg(i).Image = JDPst.adimg5

@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 5 and Exit: the setup window worked as a user works it.</summary>
+''' <summary>The setup window worked as a user works it: pick, reshape, save, the ad tab and Exit.</summary>
 Public Class SetupWindowTests
     Implements IDisposable
 

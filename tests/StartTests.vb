@@ -1,4 +1,4 @@
-''' <summary>Job 1: the setup window starts on a fresh database.</summary>
+''' <summary>The setup window starts on a fresh database.</summary>
 Public Class StartTests
     Implements IDisposable
 

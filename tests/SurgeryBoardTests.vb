@@ -1,4 +1,4 @@
-''' <summary>Jobs 6 and 7: the surgery boards opened from the setup window.</summary>
+''' <summary>The surgery boards opened from the setup window.</summary>
 Public Class SurgeryBoardTests
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 8, 9 and End: the waiting boards, Open's checks and End.</summary>
+''' <summary>The waiting boards, Open's checks and End.</summary>
 Public Class WaitingBoardTests
     Implements IDisposable
 

@@ -29,7 +29,7 @@ Public Class SurgeryStatusForm
         Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
     End Sub
     Private Sub showDaegiDisplay()   ' 화면
-        Dim msg As String
+        Dim sql As String
         Dim Dt1 As DataTable
         Dim finishingDate As String
         Dim myDate As DateTime = Date.Now
@@ -48,7 +48,7 @@ Public Class SurgeryStatusForm
                 finMinute = Val(Mid(Settings.complationMinute, 2)) * -1
         End Select
 
-        msg = String.Format(" SELECT * FROM operation WHERE 
+        sql = String.Format(" SELECT * FROM operation WHERE 
                 op_dc <> '1' 
                 And (op_y_symd = '{0}' 
                 OR op_symd = '{1}' 
@@ -61,16 +61,16 @@ Public Class SurgeryStatusForm
 
         ' Both branches close the op_gubun group opened above and append the ORDER BY.
         If finMinute = 0 Then
-            msg = msg & ") AND op_gubun <> '5' ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun "
+            sql = sql & ") AND op_gubun <> '5' ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun "
         Else
             ' op_etime is compared as an HHmm string, so the comparison follows text order within
             ' one day.
-            msg = msg & String.Format(" or                 
+            sql = sql & String.Format(" or                 
                 (op_gubun = '5' AND op_etime > '{0}')) 
                 ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun", If(Date.Now.AddMinutes(finMinute) < Date.Today, "", Date.Now.AddMinutes(finMinute).ToString("HHmm")))
         End If
 
-        Dt1 = modCommon.My_SELECT(modCommon.myCon, msg, modCommon.WSREC.DBDir)
+        Dt1 = modCommon.My_SELECT(modCommon.myCon, sql, modCommon.WSREC.DBDir)
         ' On an empty result the timer is still restarted, so polling continues. currentIndex is
         ' left unchanged here.
         If Dt1.Rows.Count = 0 Then

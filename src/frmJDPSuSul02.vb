@@ -142,8 +142,7 @@ Public Class frmJDPSuSul02
         Timer2.Start()
     End Sub
     Private Sub displayInit()
-        ' The literal 7 must match DISPLAY_ROW_COUNT and the seven data rows of the table.
-        For i = 1 To 7
+        For i = 1 To DISPLAY_ROW_COUNT
             JinName(i).Text = ""
             PName(i).Text = ""
             SA(i).Text = ""

@@ -312,7 +312,7 @@ Public Class frmJDPSuSul04
     ''' Only text is cleared. Stage colours stay until the next row overwrites them.
     ''' </summary>
     Private Sub displayInit()
-        For rr As Integer = 1 To 10
+        For rr As Integer = 1 To DISPLAY_ROW_COUNT
             Names(rr).Text = ""
             SA(rr).Text = ""
             Progress(rr).Text = ""

@@ -36,7 +36,7 @@ Partial Public Class SurgeryBoardForm
 
         '대기환자 Display
         Dim selQuery As String
-        Dim gujoRS As DataTable
+        Dim dt As DataTable
         Dim selDate As String
         Dim toMINUTE As Integer
         selDate = System.DateTime.Now.ToString("yyyyMMdd")
@@ -79,9 +79,9 @@ Partial Public Class SurgeryBoardForm
                If(System.DateTime.Now.AddMinutes(toMINUTE) < Date.Today, "", System.DateTime.Now.AddMinutes(toMINUTE).ToString("HHmm")))
         End If
 
-        gujoRS = My_SELECT(myCon, selQuery, WSREC.DBDir)
+        dt = My_SELECT(myCon, selQuery, WSREC.DBDir)
         ' An empty result still clears every row and starts Timer2, the same as the normal path.
-        If gujoRS.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
             displayInit()
             Timer2.Start()
             Exit Sub
@@ -93,22 +93,22 @@ Partial Public Class SurgeryBoardForm
         myIndex = 0
         ' Shows at most DISPLAY_ROW_COUNT rows starting at currentIndex. If the row count has
         ' dropped to currentIndex or below since the last page, the first page is shown again.
-        If currentIndex >= gujoRS.Rows.Count Then currentIndex = 0
-        For i = currentIndex To Math.Min(currentIndex + DISPLAY_ROW_COUNT - 1, gujoRS.Rows.Count - 1)
-            JinName(myIndex + 1).Text = gujoRS.Rows(i).Item("op_doctorname")
+        If currentIndex >= dt.Rows.Count Then currentIndex = 0
+        For i = currentIndex To Math.Min(currentIndex + DISPLAY_ROW_COUNT - 1, dt.Rows.Count - 1)
+            JinName(myIndex + 1).Text = dt.Rows(i).Item("op_doctorname")
             If Config.nameprotect = "0" Then
-                PName(myIndex + 1).Text = gujoRS.Rows(i).Item("op_suname")
+                PName(myIndex + 1).Text = dt.Rows(i).Item("op_suname")
             Else
                 ' Masking keeps the first character, puts "*" in place of the second, and keeps
                 ' the rest. "ABC" becomes "A*C", and a two-character name "AB" becomes "A*".
-                PName(myIndex + 1).Text = Microsoft.VisualBasic.Left(gujoRS.Rows(i).Item("op_suname"), 1) & "*" & Mid(gujoRS.Rows(i).Item("op_suname"), 3)
+                PName(myIndex + 1).Text = Microsoft.VisualBasic.Left(dt.Rows(i).Item("op_suname"), 1) & "*" & Mid(dt.Rows(i).Item("op_suname"), 3)
             End If
             ' Sex and age are joined with a slash, for example F and 52 give "F/52".
-            SexAgeLabel(myIndex + 1).Text = gujoRS.Rows(i).Item("op_sex") & "/" & gujoRS.Rows(i).Item("op_age")
+            SexAgeLabel(myIndex + 1).Text = dt.Rows(i).Item("op_sex") & "/" & dt.Rows(i).Item("op_age")
 
             ' Each stage from 1 to 5 sets both text and colour. A row with any other op_gubun
             ' keeps the empty text left by displayInit.
-            Select Case gujoRS.Rows(i).Item("op_gubun")
+            Select Case dt.Rows(i).Item("op_gubun")
                 Case "1"
                     Progress(myIndex + 1).Text = "수술예약" '수술예정
                     Progress(myIndex + 1).ForeColor = System.Drawing.Color.FromArgb(154, 154, 154)
@@ -132,7 +132,7 @@ Partial Public Class SurgeryBoardForm
         ' Paging: with 23 rows, pages start at 0, 10 and 20, and then currentIndex wraps back to
         ' 0.
         currentIndex += DISPLAY_ROW_COUNT
-        If currentIndex >= gujoRS.Rows.Count Then currentIndex = 0
+        If currentIndex >= dt.Rows.Count Then currentIndex = 0
 
         Timer2.Start()
 

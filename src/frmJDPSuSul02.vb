@@ -36,7 +36,7 @@ Public Class frmJDPSuSul02
     End Sub
     Private Sub showDaegiDisplay()
         Dim strSql As String
-        Dim DR As DataTable
+        Dim dt As DataTable
         Dim strDate As String
 
         Dim row As Integer
@@ -82,11 +82,11 @@ Public Class frmJDPSuSul02
 
         End If
 
-        DR = My_SELECT(myCon, strSql, WSREC.DBDir)
+        dt = My_SELECT(myCon, strSql, WSREC.DBDir)
 
         ' With no rows the grid is blanked, and Timer2 is still started so the query is retried on
         ' the next tick.
-        If DR.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
             displayInit()
             Timer2.Start()
             Exit Sub
@@ -100,21 +100,21 @@ Public Class frmJDPSuSul02
         ' Pages of seven are shown. With 17 rows the pages are 0-6, 7-13 and 14-16, then
         ' currentIndex becomes 21, which is at least 17, so it resets to 0. If the row count
         ' shrank to currentIndex or below, the first page is shown again.
-        If currentIndex >= DR.Rows.Count Then currentIndex = 0
-        For i = currentIndex To Math.Min(currentIndex + DISPLAY_ROW_COUNT - 1, DR.Rows.Count - 1)
-            JinName(row + 1).Text = DR.Rows(i).Item("op_doctorname")
+        If currentIndex >= dt.Rows.Count Then currentIndex = 0
+        For i = currentIndex To Math.Min(currentIndex + DISPLAY_ROW_COUNT - 1, dt.Rows.Count - 1)
+            JinName(row + 1).Text = dt.Rows(i).Item("op_doctorname")
             If JDPst.nameprotect = "0" Then '환자이름전환설정(전폭)
-                PName(row + 1).Text = DR.Rows(i).Item("op_suname")
+                PName(row + 1).Text = dt.Rows(i).Item("op_suname")
             Else
                 ' The second character is replaced with '*'. For example, "ABC" becomes "A*C" and
                 ' a one-character name becomes "A*".
-                PName(row + 1).Text = Strings.Left(DR.Rows(i).Item("op_suname"), 1) & "*" & Mid(DR.Rows(i).Item("op_suname"), 3)
+                PName(row + 1).Text = Strings.Left(dt.Rows(i).Item("op_suname"), 1) & "*" & Mid(dt.Rows(i).Item("op_suname"), 3)
             End If
-            SA(row + 1).Text = DR.Rows(i).Item("op_sex") & "/" & DR.Rows(i).Item("op_age")
+            SA(row + 1).Text = dt.Rows(i).Item("op_sex") & "/" & dt.Rows(i).Item("op_age")
 
             ' op_gubun 1 to 5 maps to the stages from reserved to done. Other values leave the
             ' Progress label blank after displayInit.
-            Select Case DR.Rows(i).Item("op_gubun")
+            Select Case dt.Rows(i).Item("op_gubun")
                 Case "1"
                     Progress(row + 1).Text = "수술예약"
                     Progress(row + 1).ForeColor = Color.FromArgb(154, 154, 154)
@@ -135,7 +135,7 @@ Public Class frmJDPSuSul02
         Next
 
         currentIndex += DISPLAY_ROW_COUNT
-        If currentIndex >= DR.Rows.Count Then
+        If currentIndex >= dt.Rows.Count Then
             currentIndex = 0
         End If
 

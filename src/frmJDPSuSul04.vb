@@ -44,13 +44,13 @@ Public Class frmJDPSuSul04
     Private Sub showDaegiDisplay()
         Dim m_sql As String
         Dim okdt As DataTable
-        Dim asysd As String  '현재날짜
+        Dim today As String  '현재날짜
         Dim d_Row As Integer
 
         Dim ndate As Date
         ndate = Date.Now
 
-        asysd = ndate.ToString("yyyyMMdd")
+        today = ndate.ToString("yyyyMMdd")
 
         Dim hmStep As Integer = 0
         ' The first character of complationMinute is a flag. "0" hides finished surgeries; "1"
@@ -74,7 +74,7 @@ Public Class frmJDPSuSul04
                 op_gubun = '1' or 
                 op_gubun = '2' or 
                 op_gubun = '3' or
-                op_gubun = '4' ", asysd, asysd, asysd)
+                op_gubun = '4' ", today, today, today)
         If hmStep = 0 Then
             m_sql &= ") AND op_gubun <> '5' 
                     ORDER BY op_y_stime, op_stime, op_h_stime, op_gubun "
